@@ -3,7 +3,7 @@ Namespace My.Resources
     '''<summary>
     '''  A strongly-typed resource class, for looking up localized strings, etc.
     '''</summary>
-    Friend Module Resources
+    Partial Friend Module Resources
 
         Private resourceCulture As Global.System.Globalization.CultureInfo
 
