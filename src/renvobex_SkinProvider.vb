@@ -646,7 +646,7 @@ Public Class renvobex_SkinProvider
 
                     If _resize <> Nothing Then
                         Dim filter As New ResizeFilter With {.Width = _resize.Width, .Height = _resize.Height}
-                        returnimage = filter.ExecuteFilter(returnimage)
+                        outputColor = filter.ExecuteFilter(outputColor)
                         filter.Dispose()
                     End If
 
@@ -810,7 +810,7 @@ Public Class renvobex_SkinProvider
                     If _resize <> Nothing Then
                         filter.Width = _resize.Width
                         filter.Height = _resize.Height
-                        returnimage = filter.ExecuteFilter(returnimage)
+                        outputColor = filter.ExecuteFilter(outputColor)
                     End If
                     filter.Dispose()
                     filter = Nothing
@@ -2361,7 +2361,7 @@ Public Class renvobex_SkinProvider
                             If _resize <> Nothing Then
                                 filter.Width = _resize.Width
                                 filter.Height = _resize.Height
-                                returnimage = filter.ExecuteFilter(returnimage)
+                                outputColor = filter.ExecuteFilter(outputColor)
                             End If
                             filter.Dispose()
                             filter = Nothing
@@ -2439,7 +2439,7 @@ Public Class renvobex_SkinProvider
                             If _resize <> Nothing Then
                                 filter.Width = _resize.Width
                                 filter.Height = _resize.Height
-                                returnimage = filter.ExecuteFilter(returnimage)
+                                outputColor = filter.ExecuteFilter(outputColor)
                             End If
                             filter.Dispose()
                             filter = Nothing
@@ -2517,7 +2517,7 @@ Public Class renvobex_SkinProvider
                             If _resize <> Nothing Then
                                 filter.Width = _resize.Width
                                 filter.Height = _resize.Height
-                                returnimage = filter.ExecuteFilter(returnimage)
+                                outputColor = filter.ExecuteFilter(outputColor)
                             End If
                             filter.Dispose()
                             filter = Nothing
