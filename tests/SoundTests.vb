@@ -1,5 +1,3 @@
-Imports MelriZa.AudioProvider
-
 ''' <summary>
 ''' Runs against the winmm stand-in in stubs/winmm, which answers True only for wave data.
 ''' </summary>
