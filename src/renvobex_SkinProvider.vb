@@ -52,8 +52,8 @@ Public Class renvobex_SkinProvider
     Private BlackTollerance As Object = 35
     ''' <summary>
     ''' Both tolerances are declared As Object, so the channel comparisons that use them bind late
-    ''' at run time. A channel must be strictly greater than the tolerance to pass; a channel equal
-    ''' to 35 counts as dark.
+    ''' at run time. A channel must reach WhiteTollerance, or be strictly greater than
+    ''' BlackTollerance, to pass; a channel equal to 35 counts as dark.
     ''' </summary>
     Private WhiteTollerance As Object = 255
 
@@ -126,6 +126,7 @@ Public Class renvobex_SkinProvider
                 Next
             Next
 
+            baseImage.Dispose()
             Return baseImage_Copy
         Catch ex As Exception
             Return Nothing
@@ -164,6 +165,7 @@ Public Class renvobex_SkinProvider
                 filter.Dispose()
             End If
 
+            baseImage.Dispose()
             Return baseImage_Copy
         Catch ex As Exception
             Return Nothing
@@ -242,7 +244,7 @@ Public Class renvobex_SkinProvider
                 Case renvobex_Skin_Subscription.GoldOld
                     returnimage = My.Resources.renvobex_skin_oldgold_shadowcolor
                 Case renvobex_Skin_Subscription.Custom
-                    returnimage = My.Resources.renvobex_skin_oldgold_shadowcolor
+                    returnimage = My.Resources.renvobex_skin_custom_shadowcolor
             End Select
 
             ' An Integer compared with Nothing is compared with 0. A hue of 0 skips the HSL pass
@@ -482,7 +484,7 @@ Public Class renvobex_SkinProvider
                     ' Three-tone blend, the heart of every custom piece. Each visible template
                     ' pixel is copied opaque into outputCoverDark. The tile colour at the matching
                     ' spot goes into outputCover with an alpha set by how bright the template
-                    ' pixel is: 140 when all three channels are above WhiteTollerance, 190 when
+                    ' pixel is: 140 when all three channels are at WhiteTollerance (255), 190 when
                     ' all three are above BlackTollerance (35), and 60 otherwise. For example, a
                     ' template pixel (200, 180, 40) passes the 35 test on every channel and takes
                     ' 190/255, about 75%, of the tile colour. A pixel (30, 200, 200) fails on R
@@ -499,7 +501,7 @@ Public Class renvobex_SkinProvider
                             ' Alpha 0 template pixels are skipped, so the outline of the finished
                             ' piece is exactly the outline of the template.
                             If c_arrow.A > 0 Then
-                                If (c_arrow.R > WhiteTollerance) And (c_arrow.G > WhiteTollerance) And (c_arrow.B > WhiteTollerance) Then
+                                If (c_arrow.R >= WhiteTollerance) And (c_arrow.G >= WhiteTollerance) And (c_arrow.B >= WhiteTollerance) Then
                                     outputCover.SetPixel(x, y, Color.FromArgb(140, c_live_light.R, c_live_light.G, c_live_light.B))
                                     outputCoverDark.SetPixel(x, y, Color.FromArgb(255, c_arrow.R, c_arrow.G, c_arrow.B))
                                 ElseIf (c_arrow.R > BlackTollerance) And (c_arrow.G > BlackTollerance) And (c_arrow.B > BlackTollerance) Then
@@ -522,6 +524,9 @@ Public Class renvobex_SkinProvider
 
                     g.Dispose()
                     g = Nothing
+                    skin_custom.Dispose()
+                    outputCover.Dispose()
+                    outputCoverDark.Dispose()
             End Select
 
             ' Written into the field, so this size becomes the default for every later corner
@@ -626,7 +631,7 @@ Public Class renvobex_SkinProvider
                             c_live_light = skin_custom.GetPixel(x + offset_x, y)
 
                             If c_arrow.A > 0 Then
-                                If (c_arrow.R > WhiteTollerance) And (c_arrow.G > WhiteTollerance) And (c_arrow.B > WhiteTollerance) Then
+                                If (c_arrow.R >= WhiteTollerance) And (c_arrow.G >= WhiteTollerance) And (c_arrow.B >= WhiteTollerance) Then
                                     outputCover.SetPixel(x, y, Color.FromArgb(140, c_live_light.R, c_live_light.G, c_live_light.B))
                                     outputCoverDark.SetPixel(x, y, Color.FromArgb(255, c_arrow.R, c_arrow.G, c_arrow.B))
                                 ElseIf (c_arrow.R > BlackTollerance) And (c_arrow.G > BlackTollerance) And (c_arrow.B > BlackTollerance) Then
@@ -654,6 +659,9 @@ Public Class renvobex_SkinProvider
 
                     g.Dispose()
                     g = Nothing
+                    skin_custom.Dispose()
+                    outputCover.Dispose()
+                    outputCoverDark.Dispose()
             End Select
             Return returnimage
         Catch ex As Exception
@@ -789,7 +797,7 @@ Public Class renvobex_SkinProvider
                             c_live_light = skin_custom.GetPixel(x + (skin_custom.Width - arrow_image.Width) \ 2, y)
 
                             If c_arrow.A > 0 Then
-                                If (c_arrow.R > WhiteTollerance) And (c_arrow.G > WhiteTollerance) And (c_arrow.B > WhiteTollerance) Then
+                                If (c_arrow.R >= WhiteTollerance) And (c_arrow.G >= WhiteTollerance) And (c_arrow.B >= WhiteTollerance) Then
                                     outputCover.SetPixel(x, y, Color.FromArgb(140, c_live_light.R, c_live_light.G, c_live_light.B))
                                     outputCoverDark.SetPixel(x, y, Color.FromArgb(255, c_arrow.R, c_arrow.G, c_arrow.B))
                                 ElseIf (c_arrow.R > BlackTollerance) And (c_arrow.G > BlackTollerance) And (c_arrow.B > BlackTollerance) Then
@@ -819,6 +827,9 @@ Public Class renvobex_SkinProvider
 
                     g.Dispose()
                     g = Nothing
+                    skin_custom.Dispose()
+                    outputCover.Dispose()
+                    outputCoverDark.Dispose()
             End Select
 
             Return returnimage
@@ -1180,6 +1191,12 @@ Public Class renvobex_SkinProvider
     Public Function GetCloseButtonImage(Optional _resize As Size = Nothing) As Image
         Try
             Dim returnimage As Image = My.Resources.renvobex_skin_common_CloseButton
+
+            If _resize <> Nothing Then
+                Dim filter As New ResizeFilter With {.Width = _resize.Width, .Height = _resize.Height}
+                returnimage = filter.ExecuteFilter(returnimage)
+                filter.Dispose()
+            End If
 
             Return returnimage
         Catch ex As Exception
@@ -2341,7 +2358,7 @@ Public Class renvobex_SkinProvider
                                     c_live_light = skin_custom.GetPixel(x + (skin_custom.Width - live_image.Width) \ 2, y)
 
                                     If c_arrow.A > 0 Then
-                                        If (c_arrow.R > WhiteTollerance) And (c_arrow.G > WhiteTollerance) And (c_arrow.B > WhiteTollerance) Then
+                                        If (c_arrow.R >= WhiteTollerance) And (c_arrow.G >= WhiteTollerance) And (c_arrow.B >= WhiteTollerance) Then
                                             outputCover.SetPixel(x, y, Color.FromArgb(140, c_live_light.R, c_live_light.G, c_live_light.B))
                                             outputCoverDark.SetPixel(x, y, Color.FromArgb(255, c_arrow.R, c_arrow.G, c_arrow.B))
                                         ElseIf (c_arrow.R > BlackTollerance) And (c_arrow.G > BlackTollerance) And (c_arrow.B > BlackTollerance) Then
@@ -2370,6 +2387,9 @@ Public Class renvobex_SkinProvider
 
                             g3.Dispose()
                             g3 = Nothing
+                            skin_custom.Dispose()
+                            outputCover.Dispose()
+                            outputCoverDark.Dispose()
 
                     End Select
                 Case renvobex_Orientation.Right
@@ -2420,7 +2440,7 @@ Public Class renvobex_SkinProvider
                                     c_live_light = skin_custom.GetPixel(x + (skin_custom.Width - live_image.Width) \ 2, y)
 
                                     If c_arrow.A > 0 Then
-                                        If (c_arrow.R > WhiteTollerance) And (c_arrow.G > WhiteTollerance) And (c_arrow.B > WhiteTollerance) Then
+                                        If (c_arrow.R >= WhiteTollerance) And (c_arrow.G >= WhiteTollerance) And (c_arrow.B >= WhiteTollerance) Then
                                             outputCover.SetPixel(x, y, Color.FromArgb(140, c_live_light.R, c_live_light.G, c_live_light.B))
                                             outputCoverDark.SetPixel(x, y, Color.FromArgb(255, c_arrow.R, c_arrow.G, c_arrow.B))
                                         ElseIf (c_arrow.R > BlackTollerance) And (c_arrow.G > BlackTollerance) And (c_arrow.B > BlackTollerance) Then
@@ -2448,6 +2468,9 @@ Public Class renvobex_SkinProvider
 
                             g3.Dispose()
                             g3 = Nothing
+                            skin_custom.Dispose()
+                            outputCover.Dispose()
+                            outputCoverDark.Dispose()
 
                     End Select
                 Case renvobex_Orientation.Left
@@ -2498,7 +2521,7 @@ Public Class renvobex_SkinProvider
                                     c_live_light = skin_custom.GetPixel(x + (skin_custom.Width - live_image.Width) \ 2, y)
 
                                     If c_arrow.A > 0 Then
-                                        If (c_arrow.R > WhiteTollerance) And (c_arrow.G > WhiteTollerance) And (c_arrow.B > WhiteTollerance) Then
+                                        If (c_arrow.R >= WhiteTollerance) And (c_arrow.G >= WhiteTollerance) And (c_arrow.B >= WhiteTollerance) Then
                                             outputCover.SetPixel(x, y, Color.FromArgb(140, c_live_light.R, c_live_light.G, c_live_light.B))
                                             outputCoverDark.SetPixel(x, y, Color.FromArgb(255, c_arrow.R, c_arrow.G, c_arrow.B))
                                         ElseIf (c_arrow.R > BlackTollerance) And (c_arrow.G > BlackTollerance) And (c_arrow.B > BlackTollerance) Then
@@ -2526,6 +2549,9 @@ Public Class renvobex_SkinProvider
 
                             g3.Dispose()
                             g3 = Nothing
+                            skin_custom.Dispose()
+                            outputCover.Dispose()
+                            outputCoverDark.Dispose()
 
                     End Select
             End Select

@@ -89,16 +89,17 @@ Public Class renvobex_Translator
     End Sub
 
     ''' <summary>
-    ''' Replaces Latin values with their Cyrillic keys, one entry at a time over the running result.
-    ''' Contains tests the unchanged input, while Replace acts on the result. Where several letters
-    ''' share a value (j, i, e), the first entry enumerated takes every match.
+    ''' Replaces Latin values with their Cyrillic keys, one entry at a time over the running result,
+    ''' longest values first so that sch, sh, ch, zh, yo, yu and ya are not split into single
+    ''' letters. Contains tests the unchanged input, while Replace acts on the result. Where several
+    ''' letters share a value (j, i, e), the first entry enumerated takes every match.
     ''' </summary>
     Public Function TranslateRutoLatin(ByVal original As String) As String
 
         Try
 
             Dim name = original
-            For Each item In wordsRU
+            For Each item In wordsRU.OrderByDescending(Function(entry) entry.Value.Length)
                 If original.Contains(item.Value) Then name = name.Replace(item.Value, item.Key)
             Next
 

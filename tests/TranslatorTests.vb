@@ -11,6 +11,7 @@ Public Class TranslatorTests
     Public Sub TranslateRutoLatin_GivesCyrillicLettersAndTheFirstOfASharedValue()
         Dim translator As New renvobex_Translator()
         Assert.Equal("жук", translator.TranslateRutoLatin("zhuk"))
+        Assert.Equal("шуба, чай, яблоко, Юла, щи", translator.TranslateRutoLatin("shuba, chaj, yabloko, Yula, schi"))
         Assert.Equal("й", translator.TranslateRutoLatin("j"))
     End Sub
 

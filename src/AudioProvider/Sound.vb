@@ -33,6 +33,12 @@ Namespace AudioProvider
         Private Const SND_ALIAS_ID As Integer = 1114112
 
         ''' <summary>
+        ''' The wave image of the last resource started in the background. PlaySound goes on reading
+        ''' it after the call returns, so it stays pinned until another resource starts.
+        ''' </summary>
+        Private Shared playingBuffer As GCHandle
+
+        ''' <summary>
         ''' Only shared members are used, so no instance is created.
         ''' </summary>
         Private Sub New()
@@ -96,7 +102,15 @@ Namespace AudioProvider
                 flags = flags Or SND_ASYNC Or SND_NOSTOP Or SND_NOWAIT
             End If
 
-            Return PlaySound(buf, 0, flags)
+            Dim pinned As GCHandle = GCHandle.Alloc(buf, GCHandleType.Pinned)
+            Dim played As Boolean = PlaySound(buf, 0, flags)
+            If played And (flags And SND_ASYNC) <> 0 Then
+                If playingBuffer.IsAllocated Then playingBuffer.Free()
+                playingBuffer = pinned
+            Else
+                pinned.Free()
+            End If
+            Return played
 
         End Function
 
