@@ -29,7 +29,7 @@ Namespace AudioProvider
         Private Const SND_NOWAIT As Integer = 8192
         Private Const SND_ALIAS As Integer = 65536
         Private Const SND_FILENAME As Integer = 131072
-        Private Const SND_RESOURCE As Integer = 262148 '40004
+        Private Const SND_RESOURCE As Integer = &H40004
         Private Const SND_ALIAS_ID As Integer = 1114112
 
         ''' <summary>
