@@ -492,24 +492,24 @@ Public Class renvobex_SkinProvider
                     ' transparent in both layers and so in the result.
                     For x As Integer = 0 To corner_image.Width - 1
                         For y As Integer = 0 To corner_image.Height - 1
-                            Dim c_arrow As New Color
-                            Dim c_live_light As New Color
+                            Dim c_template As New Color
+                            Dim c_tile As New Color
 
-                            c_arrow = corner_image.GetPixel(x, y)
-                            c_live_light = skin_custom.GetPixel(x + offset_x, y + offset_y)
+                            c_template = corner_image.GetPixel(x, y)
+                            c_tile = skin_custom.GetPixel(x + offset_x, y + offset_y)
 
                             ' Alpha 0 template pixels are skipped, so the outline of the finished
                             ' piece is exactly the outline of the template.
-                            If c_arrow.A > 0 Then
-                                If (c_arrow.R >= WhiteTollerance) And (c_arrow.G >= WhiteTollerance) And (c_arrow.B >= WhiteTollerance) Then
-                                    outputCover.SetPixel(x, y, Color.FromArgb(140, c_live_light.R, c_live_light.G, c_live_light.B))
-                                    outputCoverDark.SetPixel(x, y, Color.FromArgb(255, c_arrow.R, c_arrow.G, c_arrow.B))
-                                ElseIf (c_arrow.R > BlackTollerance) And (c_arrow.G > BlackTollerance) And (c_arrow.B > BlackTollerance) Then
-                                    outputCover.SetPixel(x, y, Color.FromArgb(190, c_live_light.R, c_live_light.G, c_live_light.B))
-                                    outputCoverDark.SetPixel(x, y, Color.FromArgb(255, c_arrow.R, c_arrow.G, c_arrow.B))
+                            If c_template.A > 0 Then
+                                If (c_template.R >= WhiteTollerance) And (c_template.G >= WhiteTollerance) And (c_template.B >= WhiteTollerance) Then
+                                    outputCover.SetPixel(x, y, Color.FromArgb(140, c_tile.R, c_tile.G, c_tile.B))
+                                    outputCoverDark.SetPixel(x, y, Color.FromArgb(255, c_template.R, c_template.G, c_template.B))
+                                ElseIf (c_template.R > BlackTollerance) And (c_template.G > BlackTollerance) And (c_template.B > BlackTollerance) Then
+                                    outputCover.SetPixel(x, y, Color.FromArgb(190, c_tile.R, c_tile.G, c_tile.B))
+                                    outputCoverDark.SetPixel(x, y, Color.FromArgb(255, c_template.R, c_template.G, c_template.B))
                                 Else
-                                    outputCover.SetPixel(x, y, Color.FromArgb(60, c_live_light.R, c_live_light.G, c_live_light.B))
-                                    outputCoverDark.SetPixel(x, y, Color.FromArgb(255, c_arrow.R, c_arrow.G, c_arrow.B))
+                                    outputCover.SetPixel(x, y, Color.FromArgb(60, c_tile.R, c_tile.G, c_tile.B))
+                                    outputCoverDark.SetPixel(x, y, Color.FromArgb(255, c_template.R, c_template.G, c_template.B))
                                 End If
                             End If
                         Next
@@ -624,22 +624,22 @@ Public Class renvobex_SkinProvider
                     ' pixels stay transparent in the result.
                     For x As Integer = 0 To metal_image.Width - 2
                         For y As Integer = 0 To metal_image.Height - 2
-                            Dim c_arrow As New Color
-                            Dim c_live_light As New Color
+                            Dim c_template As New Color
+                            Dim c_tile As New Color
 
-                            c_arrow = metal_image.GetPixel(x, y)
-                            c_live_light = skin_custom.GetPixel(x + offset_x, y)
+                            c_template = metal_image.GetPixel(x, y)
+                            c_tile = skin_custom.GetPixel(x + offset_x, y)
 
-                            If c_arrow.A > 0 Then
-                                If (c_arrow.R >= WhiteTollerance) And (c_arrow.G >= WhiteTollerance) And (c_arrow.B >= WhiteTollerance) Then
-                                    outputCover.SetPixel(x, y, Color.FromArgb(140, c_live_light.R, c_live_light.G, c_live_light.B))
-                                    outputCoverDark.SetPixel(x, y, Color.FromArgb(255, c_arrow.R, c_arrow.G, c_arrow.B))
-                                ElseIf (c_arrow.R > BlackTollerance) And (c_arrow.G > BlackTollerance) And (c_arrow.B > BlackTollerance) Then
-                                    outputCover.SetPixel(x, y, Color.FromArgb(190, c_live_light.R, c_live_light.G, c_live_light.B))
-                                    outputCoverDark.SetPixel(x, y, Color.FromArgb(255, c_arrow.R, c_arrow.G, c_arrow.B))
+                            If c_template.A > 0 Then
+                                If (c_template.R >= WhiteTollerance) And (c_template.G >= WhiteTollerance) And (c_template.B >= WhiteTollerance) Then
+                                    outputCover.SetPixel(x, y, Color.FromArgb(140, c_tile.R, c_tile.G, c_tile.B))
+                                    outputCoverDark.SetPixel(x, y, Color.FromArgb(255, c_template.R, c_template.G, c_template.B))
+                                ElseIf (c_template.R > BlackTollerance) And (c_template.G > BlackTollerance) And (c_template.B > BlackTollerance) Then
+                                    outputCover.SetPixel(x, y, Color.FromArgb(190, c_tile.R, c_tile.G, c_tile.B))
+                                    outputCoverDark.SetPixel(x, y, Color.FromArgb(255, c_template.R, c_template.G, c_template.B))
                                 Else
-                                    outputCover.SetPixel(x, y, Color.FromArgb(60, c_live_light.R, c_live_light.G, c_live_light.B))
-                                    outputCoverDark.SetPixel(x, y, Color.FromArgb(255, c_arrow.R, c_arrow.G, c_arrow.B))
+                                    outputCover.SetPixel(x, y, Color.FromArgb(60, c_tile.R, c_tile.G, c_tile.B))
+                                    outputCoverDark.SetPixel(x, y, Color.FromArgb(255, c_template.R, c_template.G, c_template.B))
                                 End If
                             End If
                         Next
@@ -786,26 +786,26 @@ Public Class renvobex_SkinProvider
 
                     For x As Integer = 0 To arrow_image.Width - 1
                         For y As Integer = 0 To arrow_image.Height - 1
-                            Dim c_arrow As New Color
-                            Dim c_live_light As New Color
+                            Dim c_template As New Color
+                            Dim c_tile As New Color
 
-                            c_arrow = arrow_image.GetPixel(x, y)
+                            c_template = arrow_image.GetPixel(x, y)
                             ' Colour is taken from the horizontal centre of the tile's top rows.
                             ' For Top and Bottom, the 168-wide tile and the 62-wide arrow give
                             ' columns 53 to 114. For Left and Right the turned tile is 62 wide, so
                             ' the offset is 0.
-                            c_live_light = skin_custom.GetPixel(x + (skin_custom.Width - arrow_image.Width) \ 2, y)
+                            c_tile = skin_custom.GetPixel(x + (skin_custom.Width - arrow_image.Width) \ 2, y)
 
-                            If c_arrow.A > 0 Then
-                                If (c_arrow.R >= WhiteTollerance) And (c_arrow.G >= WhiteTollerance) And (c_arrow.B >= WhiteTollerance) Then
-                                    outputCover.SetPixel(x, y, Color.FromArgb(140, c_live_light.R, c_live_light.G, c_live_light.B))
-                                    outputCoverDark.SetPixel(x, y, Color.FromArgb(255, c_arrow.R, c_arrow.G, c_arrow.B))
-                                ElseIf (c_arrow.R > BlackTollerance) And (c_arrow.G > BlackTollerance) And (c_arrow.B > BlackTollerance) Then
-                                    outputCover.SetPixel(x, y, Color.FromArgb(190, c_live_light.R, c_live_light.G, c_live_light.B))
-                                    outputCoverDark.SetPixel(x, y, Color.FromArgb(255, c_arrow.R, c_arrow.G, c_arrow.B))
+                            If c_template.A > 0 Then
+                                If (c_template.R >= WhiteTollerance) And (c_template.G >= WhiteTollerance) And (c_template.B >= WhiteTollerance) Then
+                                    outputCover.SetPixel(x, y, Color.FromArgb(140, c_tile.R, c_tile.G, c_tile.B))
+                                    outputCoverDark.SetPixel(x, y, Color.FromArgb(255, c_template.R, c_template.G, c_template.B))
+                                ElseIf (c_template.R > BlackTollerance) And (c_template.G > BlackTollerance) And (c_template.B > BlackTollerance) Then
+                                    outputCover.SetPixel(x, y, Color.FromArgb(190, c_tile.R, c_tile.G, c_tile.B))
+                                    outputCoverDark.SetPixel(x, y, Color.FromArgb(255, c_template.R, c_template.G, c_template.B))
                                 Else
-                                    outputCover.SetPixel(x, y, Color.FromArgb(60, c_live_light.R, c_live_light.G, c_live_light.B))
-                                    outputCoverDark.SetPixel(x, y, Color.FromArgb(255, c_arrow.R, c_arrow.G, c_arrow.B))
+                                    outputCover.SetPixel(x, y, Color.FromArgb(60, c_tile.R, c_tile.G, c_tile.B))
+                                    outputCoverDark.SetPixel(x, y, Color.FromArgb(255, c_template.R, c_template.G, c_template.B))
                                 End If
                             End If
                         Next
@@ -2342,38 +2342,38 @@ Public Class renvobex_SkinProvider
                             Dim outputCover As New Bitmap(skin_custom.Width, skin_custom.Height)
                             Dim outputCoverDark As New Bitmap(live_image.Width, live_image.Height)
                             Dim outputColor As New Bitmap(live_image.Width, live_image.Height)
-                            Dim g3 As Graphics = Graphics.FromImage(outputColor)
+                            Dim g As Graphics = Graphics.FromImage(outputColor)
 
-                            g3.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
-                            g3.CompositingQuality = Drawing2D.CompositingQuality.HighQuality
+                            g.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
+                            g.CompositingQuality = Drawing2D.CompositingQuality.HighQuality
 
                             For x As Integer = 0 To live_image.Width - 1
                                 For y As Integer = 0 To live_image.Height - 1
-                                    Dim c_arrow As New Color
-                                    Dim c_live_light As New Color
+                                    Dim c_template As New Color
+                                    Dim c_tile As New Color
 
-                                    c_arrow = live_image.GetPixel(x, y)
+                                    c_template = live_image.GetPixel(x, y)
                                     ' With tile and template the same width, this offset works out
                                     ' to 0.
-                                    c_live_light = skin_custom.GetPixel(x + (skin_custom.Width - live_image.Width) \ 2, y)
+                                    c_tile = skin_custom.GetPixel(x + (skin_custom.Width - live_image.Width) \ 2, y)
 
-                                    If c_arrow.A > 0 Then
-                                        If (c_arrow.R >= WhiteTollerance) And (c_arrow.G >= WhiteTollerance) And (c_arrow.B >= WhiteTollerance) Then
-                                            outputCover.SetPixel(x, y, Color.FromArgb(140, c_live_light.R, c_live_light.G, c_live_light.B))
-                                            outputCoverDark.SetPixel(x, y, Color.FromArgb(255, c_arrow.R, c_arrow.G, c_arrow.B))
-                                        ElseIf (c_arrow.R > BlackTollerance) And (c_arrow.G > BlackTollerance) And (c_arrow.B > BlackTollerance) Then
-                                            outputCover.SetPixel(x, y, Color.FromArgb(190, c_live_light.R, c_live_light.G, c_live_light.B))
-                                            outputCoverDark.SetPixel(x, y, Color.FromArgb(255, c_arrow.R, c_arrow.G, c_arrow.B))
+                                    If c_template.A > 0 Then
+                                        If (c_template.R >= WhiteTollerance) And (c_template.G >= WhiteTollerance) And (c_template.B >= WhiteTollerance) Then
+                                            outputCover.SetPixel(x, y, Color.FromArgb(140, c_tile.R, c_tile.G, c_tile.B))
+                                            outputCoverDark.SetPixel(x, y, Color.FromArgb(255, c_template.R, c_template.G, c_template.B))
+                                        ElseIf (c_template.R > BlackTollerance) And (c_template.G > BlackTollerance) And (c_template.B > BlackTollerance) Then
+                                            outputCover.SetPixel(x, y, Color.FromArgb(190, c_tile.R, c_tile.G, c_tile.B))
+                                            outputCoverDark.SetPixel(x, y, Color.FromArgb(255, c_template.R, c_template.G, c_template.B))
                                         Else
-                                            outputCover.SetPixel(x, y, Color.FromArgb(60, c_live_light.R, c_live_light.G, c_live_light.B))
-                                            outputCoverDark.SetPixel(x, y, Color.FromArgb(255, c_arrow.R, c_arrow.G, c_arrow.B))
+                                            outputCover.SetPixel(x, y, Color.FromArgb(60, c_tile.R, c_tile.G, c_tile.B))
+                                            outputCoverDark.SetPixel(x, y, Color.FromArgb(255, c_template.R, c_template.G, c_template.B))
                                         End If
                                     End If
                                 Next
                             Next
                             ' Opaque template first, then the tinted layer over it.
-                            g3.DrawImage(outputCoverDark, 0, 0)
-                            g3.DrawImage(outputCover, 0, 0)
+                            g.DrawImage(outputCoverDark, 0, 0)
+                            g.DrawImage(outputCover, 0, 0)
 
                             If _resize <> Nothing Then
                                 filter.Width = _resize.Width
@@ -2385,8 +2385,8 @@ Public Class renvobex_SkinProvider
 
                             returnimage = outputColor
 
-                            g3.Dispose()
-                            g3 = Nothing
+                            g.Dispose()
+                            g = Nothing
                             skin_custom.Dispose()
                             outputCover.Dispose()
                             outputCoverDark.Dispose()
@@ -2426,35 +2426,35 @@ Public Class renvobex_SkinProvider
                             Dim outputCover As New Bitmap(skin_custom.Width, skin_custom.Height)
                             Dim outputCoverDark As New Bitmap(live_image.Width, live_image.Height)
                             Dim outputColor As New Bitmap(live_image.Width, live_image.Height)
-                            Dim g3 As Graphics = Graphics.FromImage(outputColor)
+                            Dim g As Graphics = Graphics.FromImage(outputColor)
 
-                            g3.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
-                            g3.CompositingQuality = Drawing2D.CompositingQuality.HighQuality
+                            g.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
+                            g.CompositingQuality = Drawing2D.CompositingQuality.HighQuality
 
                             For x As Integer = 0 To live_image.Width - 1
                                 For y As Integer = 0 To live_image.Height - 1
-                                    Dim c_arrow As New Color
-                                    Dim c_live_light As New Color
+                                    Dim c_template As New Color
+                                    Dim c_tile As New Color
 
-                                    c_arrow = live_image.GetPixel(x, y)
-                                    c_live_light = skin_custom.GetPixel(x + (skin_custom.Width - live_image.Width) \ 2, y)
+                                    c_template = live_image.GetPixel(x, y)
+                                    c_tile = skin_custom.GetPixel(x + (skin_custom.Width - live_image.Width) \ 2, y)
 
-                                    If c_arrow.A > 0 Then
-                                        If (c_arrow.R >= WhiteTollerance) And (c_arrow.G >= WhiteTollerance) And (c_arrow.B >= WhiteTollerance) Then
-                                            outputCover.SetPixel(x, y, Color.FromArgb(140, c_live_light.R, c_live_light.G, c_live_light.B))
-                                            outputCoverDark.SetPixel(x, y, Color.FromArgb(255, c_arrow.R, c_arrow.G, c_arrow.B))
-                                        ElseIf (c_arrow.R > BlackTollerance) And (c_arrow.G > BlackTollerance) And (c_arrow.B > BlackTollerance) Then
-                                            outputCover.SetPixel(x, y, Color.FromArgb(190, c_live_light.R, c_live_light.G, c_live_light.B))
-                                            outputCoverDark.SetPixel(x, y, Color.FromArgb(255, c_arrow.R, c_arrow.G, c_arrow.B))
+                                    If c_template.A > 0 Then
+                                        If (c_template.R >= WhiteTollerance) And (c_template.G >= WhiteTollerance) And (c_template.B >= WhiteTollerance) Then
+                                            outputCover.SetPixel(x, y, Color.FromArgb(140, c_tile.R, c_tile.G, c_tile.B))
+                                            outputCoverDark.SetPixel(x, y, Color.FromArgb(255, c_template.R, c_template.G, c_template.B))
+                                        ElseIf (c_template.R > BlackTollerance) And (c_template.G > BlackTollerance) And (c_template.B > BlackTollerance) Then
+                                            outputCover.SetPixel(x, y, Color.FromArgb(190, c_tile.R, c_tile.G, c_tile.B))
+                                            outputCoverDark.SetPixel(x, y, Color.FromArgb(255, c_template.R, c_template.G, c_template.B))
                                         Else
-                                            outputCover.SetPixel(x, y, Color.FromArgb(60, c_live_light.R, c_live_light.G, c_live_light.B))
-                                            outputCoverDark.SetPixel(x, y, Color.FromArgb(255, c_arrow.R, c_arrow.G, c_arrow.B))
+                                            outputCover.SetPixel(x, y, Color.FromArgb(60, c_tile.R, c_tile.G, c_tile.B))
+                                            outputCoverDark.SetPixel(x, y, Color.FromArgb(255, c_template.R, c_template.G, c_template.B))
                                         End If
                                     End If
                                 Next
                             Next
-                            g3.DrawImage(outputCoverDark, 0, 0)
-                            g3.DrawImage(outputCover, 0, 0)
+                            g.DrawImage(outputCoverDark, 0, 0)
+                            g.DrawImage(outputCover, 0, 0)
 
                             If _resize <> Nothing Then
                                 filter.Width = _resize.Width
@@ -2466,8 +2466,8 @@ Public Class renvobex_SkinProvider
 
                             returnimage = outputColor
 
-                            g3.Dispose()
-                            g3 = Nothing
+                            g.Dispose()
+                            g = Nothing
                             skin_custom.Dispose()
                             outputCover.Dispose()
                             outputCoverDark.Dispose()
@@ -2507,35 +2507,35 @@ Public Class renvobex_SkinProvider
                             Dim outputCover As New Bitmap(skin_custom.Width, skin_custom.Height)
                             Dim outputCoverDark As New Bitmap(live_image.Width, live_image.Height)
                             Dim outputColor As New Bitmap(live_image.Width, live_image.Height)
-                            Dim g3 As Graphics = Graphics.FromImage(outputColor)
+                            Dim g As Graphics = Graphics.FromImage(outputColor)
 
-                            g3.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
-                            g3.CompositingQuality = Drawing2D.CompositingQuality.HighQuality
+                            g.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
+                            g.CompositingQuality = Drawing2D.CompositingQuality.HighQuality
 
                             For x As Integer = 0 To live_image.Width - 1
                                 For y As Integer = 0 To live_image.Height - 1
-                                    Dim c_arrow As New Color
-                                    Dim c_live_light As New Color
+                                    Dim c_template As New Color
+                                    Dim c_tile As New Color
 
-                                    c_arrow = live_image.GetPixel(x, y)
-                                    c_live_light = skin_custom.GetPixel(x + (skin_custom.Width - live_image.Width) \ 2, y)
+                                    c_template = live_image.GetPixel(x, y)
+                                    c_tile = skin_custom.GetPixel(x + (skin_custom.Width - live_image.Width) \ 2, y)
 
-                                    If c_arrow.A > 0 Then
-                                        If (c_arrow.R >= WhiteTollerance) And (c_arrow.G >= WhiteTollerance) And (c_arrow.B >= WhiteTollerance) Then
-                                            outputCover.SetPixel(x, y, Color.FromArgb(140, c_live_light.R, c_live_light.G, c_live_light.B))
-                                            outputCoverDark.SetPixel(x, y, Color.FromArgb(255, c_arrow.R, c_arrow.G, c_arrow.B))
-                                        ElseIf (c_arrow.R > BlackTollerance) And (c_arrow.G > BlackTollerance) And (c_arrow.B > BlackTollerance) Then
-                                            outputCover.SetPixel(x, y, Color.FromArgb(190, c_live_light.R, c_live_light.G, c_live_light.B))
-                                            outputCoverDark.SetPixel(x, y, Color.FromArgb(255, c_arrow.R, c_arrow.G, c_arrow.B))
+                                    If c_template.A > 0 Then
+                                        If (c_template.R >= WhiteTollerance) And (c_template.G >= WhiteTollerance) And (c_template.B >= WhiteTollerance) Then
+                                            outputCover.SetPixel(x, y, Color.FromArgb(140, c_tile.R, c_tile.G, c_tile.B))
+                                            outputCoverDark.SetPixel(x, y, Color.FromArgb(255, c_template.R, c_template.G, c_template.B))
+                                        ElseIf (c_template.R > BlackTollerance) And (c_template.G > BlackTollerance) And (c_template.B > BlackTollerance) Then
+                                            outputCover.SetPixel(x, y, Color.FromArgb(190, c_tile.R, c_tile.G, c_tile.B))
+                                            outputCoverDark.SetPixel(x, y, Color.FromArgb(255, c_template.R, c_template.G, c_template.B))
                                         Else
-                                            outputCover.SetPixel(x, y, Color.FromArgb(60, c_live_light.R, c_live_light.G, c_live_light.B))
-                                            outputCoverDark.SetPixel(x, y, Color.FromArgb(255, c_arrow.R, c_arrow.G, c_arrow.B))
+                                            outputCover.SetPixel(x, y, Color.FromArgb(60, c_tile.R, c_tile.G, c_tile.B))
+                                            outputCoverDark.SetPixel(x, y, Color.FromArgb(255, c_template.R, c_template.G, c_template.B))
                                         End If
                                     End If
                                 Next
                             Next
-                            g3.DrawImage(outputCoverDark, 0, 0)
-                            g3.DrawImage(outputCover, 0, 0)
+                            g.DrawImage(outputCoverDark, 0, 0)
+                            g.DrawImage(outputCover, 0, 0)
 
                             If _resize <> Nothing Then
                                 filter.Width = _resize.Width
@@ -2547,8 +2547,8 @@ Public Class renvobex_SkinProvider
 
                             returnimage = outputColor
 
-                            g3.Dispose()
-                            g3 = Nothing
+                            g.Dispose()
+                            g = Nothing
                             skin_custom.Dispose()
                             outputCover.Dispose()
                             outputCoverDark.Dispose()
